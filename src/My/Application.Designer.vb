@@ -1,0 +1,22 @@
+Option Strict On
+Option Explicit On
+
+
+Namespace My
+
+    'The start: the compiler's My template supplies Sub Main, which runs My.Application.
+    Partial Friend Class MyApplication
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+        Public Sub New()
+            MyBase.New(Global.Microsoft.VisualBasic.ApplicationServices.AuthenticationMode.Windows)
+            Me.SaveMySettingsOnExit = True
+            Me.ShutDownStyle = Global.Microsoft.VisualBasic.ApplicationServices.ShutdownMode.AfterMainFormCloses
+        End Sub
+
+        <Global.System.Diagnostics.DebuggerStepThroughAttribute()>  _
+        Protected Overrides Sub OnCreateMainForm()
+            Me.MainForm = Global.ChangingTextInParentFormFromChildForm.Form1
+        End Sub
+    End Class
+End Namespace
