@@ -2,8 +2,8 @@
 
 ''' <summary>
 ''' Drives the program's forms as a user would: set a text box, click a button, read the result.
-''' Each test runs on a UI thread of its own, which holds its own default instances (My.Forms), and
-''' closes every form it opened.
+''' Each test runs its forms, and the default instances it reaches through My.Forms, on one thread
+''' of its own, and closes every form it opened.
 ''' </summary>
 Public Class FormsTests
 
