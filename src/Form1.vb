@@ -12,7 +12,7 @@ Public Class Form1
   ''' </summary>
   Private Sub InitAndShowFrm2()
     If frm2 Is Nothing OrElse frm2.IsDisposed Then
-      frm2 = New Form2
+      frm2 = Form2
     End If
 
     If Not (frm2.Visible) Then

@@ -146,7 +146,8 @@ Public Class FormsTests
     OnUiThread(
       Sub()
         ShownForm1().ButtonShowForm2.PerformClick()
-        OpenOne(Of Form2)().ButtonShowForm3.PerformClick()
+        Dim f2 As Form2 = OpenOne(Of Form2)()
+        f2.ButtonShowForm3.PerformClick()
         Dim f3 As Form3 = OpenOne(Of Form3)()
         f3.TextBoxValue.Text = "Erin"
 
@@ -166,7 +167,7 @@ Public Class FormsTests
         closer.Dispose()
 
         Assert.NotNull(messageBox)
-        Assert.Equal("Erin", My.MyProject.Forms.Form2.TextBoxValue.Text)
+        Assert.Equal("Erin", f2.TextBoxValue.Text)
       End Sub)
   End Sub
 End Class
